@@ -1,0 +1,54 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MakeSelectionButton As System.Windows.Forms.Button
+    Friend WithEvents MoveSelectButton As System.Windows.Forms.Button
+    Friend WithEvents TabPage11 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage12 As System.Windows.Forms.TabPage
+    Friend WithEvents KeyboardButton As System.Windows.Forms.Button
+    Friend WithEvents TivoButton As System.Windows.Forms.Button
+    Friend WithEvents SpeakButton As System.Windows.Forms.Button
+    Friend WithEvents PrayButton As System.Windows.Forms.Button
+    Friend WithEvents ToolsButton As System.Windows.Forms.Button
+    Friend WithEvents IphoneButton As System.Windows.Forms.Button
+    Friend WithEvents IphoneGoButton As System.Windows.Forms.Button
+    Friend WithEvents ScrollUpButton As System.Windows.Forms.Button
+    Friend WithEvents PrayerGoButton As System.Windows.Forms.Button
+    Friend WithEvents ScrollDownButton As System.Windows.Forms.Button
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents PrayerListBox As System.Windows.Forms.ListBox
+    Friend WithEvents PrayerBottomButton As System.Windows.Forms.Button
+    Friend WithEvents PrayerTopButton As System.Windows.Forms.Button
+    Friend WithEvents Phrases9Button As System.Windows.Forms.Button
+    Friend WithEvents Phrases8Button As System.Windows.Forms.Button
+    Friend WithEvents Phrases7Button As System.Windows.Forms.Button
+    Friend WithEvents Phrases6Button As System.Windows.Forms.Button
+    Friend WithEvents Phrases5Button As System.Windows.Forms.Button
+    Friend WithEvents Phrases4Button As System.Windows.Forms.Button
+    Friend WithEvents Phrases3Button As System.Windows.Forms.Button
+    Friend WithEvents Phrases2Button As System.Windows.Forms.Button
+    Friend WithEvents Phrases1Button As System.Windows.Forms.Button
+    Friend WithEvents PhrasesGuestButton As System.Windows.Forms.Button
+    Friend WithEvents PhrasesOtherButton As System.Windows.Forms.Button
+    Friend WithEvents PhrasesGrandkidsButton As System.Windows.Forms.Button
+    Friend WithEvents PhrasesFamilyButton As System.Windows.Forms.Button
+    Friend WithEvents PhrasesBodyButton As System.Windows.Forms.Button
+    Friend WithEvents PhrasesFoodButton As System.Windows.Forms.Button
+    Friend WithEvents PhrasesBathroomButton As System.Windows.Forms.Button
+    Friend WithEvents PhrasesGoButton As System.Windows.Forms.Button
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents ControlVolDownButton As System.Windows.Forms.Button
+    Friend WithEvents ControlVolUpButton As System.Windows.Forms.Button
+    Friend WithEvents ControlStopButton As System.Windows.Forms.Button
+    Friend WithEvents ControlNoButton As System.Windows.Forms.Button
+    Friend WithEvents ControlYesButton As System.Windows.Forms.Button
+    Friend WithEvents ControlGoButton As System.Windows.Forms.Button
+    Friend WithEvents Control6Button As System.Windows.Forms.Button
+    Friend WithEvents Control5Button As System.Windows.Forms.Button
+    Friend WithEvents Control4Button As System.Windows.Forms.Button
+    Friend WithEvents Control3Button As System.Windows.Forms.Button
+    Friend WithEvents ControlNewsButton As System.Windows.Forms.Button
+    Friend WithEvents ControlOtherButton As System.Windows.Forms.Button
+    Friend WithEvents ControlControlButton As System.Windows.Forms.Button
+    Friend WithEvents ControlCommButton As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,54 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ControlFunButton As Button
+    Friend WithEvents ControlMusicButton As Button
+    Friend WithEvents ControlUtilitiesButton As Button
+    Friend WithEvents Control2Button As Button
+    Friend WithEvents Control1Button As Button
+    Friend WithEvents BehaviorMap2 As EyeXFramework.Forms.BehaviorMap
+    Friend WithEvents KeyboardSpeakButton As Button
+    Friend WithEvents KeyboardClearButton As Button
+    Friend WithEvents KeyboardBackButton As Button
+    Friend WithEvents KeyboardTB As TextBox
+    Friend WithEvents KeyboardGoButton As Button
+    Friend WithEvents KeyboardQuestionButton As Button
+    Friend WithEvents KeyboardCommaButton As Button
+    Friend WithEvents KeyboardPeriodButton As Button
+    Friend WithEvents KeyboardSpaceButton As Button
+    Friend WithEvents KeyboardZButton As Button
+    Friend WithEvents KeyboardYButton As Button
+    Friend WithEvents KeyboardXButton As Button
+    Friend WithEvents KeyboardWButton As Button
+    Friend WithEvents KeyboardVButton As Button
+    Friend WithEvents KeyboardUButton As Button
+    Friend WithEvents KeyboardTButton As Button
+    Friend WithEvents KeyboardSButton As Button
+    Friend WithEvents KeyboardRButton As Button
+    Friend WithEvents KeyboardQButton As Button
+    Friend WithEvents KeyboardPButton As Button
+    Friend WithEvents KeyboardOButton As Button
+    Friend WithEvents KeyboardNButton As Button
+    Friend WithEvents KeyboardMButton As Button
+    Friend WithEvents KeyboardLButton As Button
+    Friend WithEvents KeyboardKButton As Button
+    Friend WithEvents KeyboardJButton As Button
+    Friend WithEvents KeyboardIButton As Button
+    Friend WithEvents KeyboardHButton As Button
+    Friend WithEvents KeyboardGButton As Button
+    Friend WithEvents KeyboardFButton As Button
+    Friend WithEvents KeyboardEButton As Button
+    Friend WithEvents KeyboardDButton As Button
+    Friend WithEvents KeyboardCButton As Button
+    Friend WithEvents KeyboardBButton As Button
+    Friend WithEvents KeyboardAButton As Button
+    Friend WithEvents BehaviorMap3 As EyeXFramework.Forms.BehaviorMap
+    Friend WithEvents BehaviorMap4 As EyeXFramework.Forms.BehaviorMap
+    Friend WithEvents BehaviorMap5 As EyeXFramework.Forms.BehaviorMap
+    Friend WithEvents BehaviorMap6 As EyeXFramework.Forms.BehaviorMap
+    Friend WithEvents BehaviorMap7 As EyeXFramework.Forms.BehaviorMap
+    Friend WithEvents KeyboardPhoneButton As Button
+    Friend WithEvents IphoneSelectButton As Button
+    Friend WithEvents KeyboardWord6Button As Button
+    Friend WithEvents KeyboardWord5Button As Button
+End Class
