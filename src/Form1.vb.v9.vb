@@ -131,23 +131,26 @@ Partial Public Class Form1
                 Dim s As String = KeyboardTB.Text
                 s = s.Trim()
 
+                ' GazeBrowser opens the home page, so it comes first and the typed address
+                ' replaces it.
                 If s.Length > s.Replace("http://", "").Length Then
+                    GazeBrowser()
                     WebBrowser1.Navigate(s)
                     TabControl1.SelectedTab = TabPage13
                 Else
                     If s.Length > s.Replace("www", "").Length Then
-                        WebBrowser1.Navigate("http://" + s)
                         GazeBrowser()
+                        WebBrowser1.Navigate("http://" + s)
                         TabControl1.SelectedTab = TabPage13
                     ElseIf s.Length > s.Replace("mail", "").Length Then
+                        GazeBrowser()
                         WebBrowser1.Navigate("http://" + s)
                         TabControl1.SelectedTab = TabPage13
-                        GazeBrowser()
 
                     Else
+                        GazeBrowser()
                         WebBrowser1.Navigate("http://www." + s + ".com")
                         TabControl1.SelectedTab = TabPage13
-                        GazeBrowser()
 
                     End If
                 End If
