@@ -1,11 +1,14 @@
 ' The TiVo and the serial device through their stand-ins in stubs/.
 Public Class DeviceTests
 
+    Public Sub New()
+        ForgetSettings()
+    End Sub
+
     Private Const SerialLink As String = "/dev/ttyUSB9"
 
     <Fact>
     Public Sub TivoKeyThenGoSendsItsCode()
-        ForgetSettings()
         Using tivo As New StandIn("tivo.sh")
             Dim form As Form1 = OpenForm()
             Try
@@ -22,7 +25,6 @@ Public Class DeviceTests
 
     <Fact>
     Public Sub TivoAddressIsKeptWhenValid()
-        ForgetSettings()
         Dim form As Form1 = OpenForm()
         form.TabControl1.SelectedTab = form.TabPage3
         form.IPTB.Text = "127.0.0.1"
@@ -44,7 +46,6 @@ Public Class DeviceTests
 
     <Fact>
     Public Sub GazeSpeedIsKeptWhenWholeNumber()
-        ForgetSettings()
         Dim form As Form1 = OpenForm()
         form.TabControl1.SelectedTab = form.TabPage8
         form.SpeedTB.Text = "250"
@@ -67,7 +68,6 @@ Public Class DeviceTests
 
     <Fact>
     Public Sub StartWithNothingSavedKeepsTheDefaults()
-        ForgetSettings()
         OpenForm().Close()
 
         Dim form As Form1 = OpenForm()
@@ -141,8 +141,7 @@ Public Class DeviceTests
     <Fact>
     Public Sub DeviceKeyWithTivoKeySelectedShowsTivoButton()
         Using device As New StandIn("serial-device.sh", SerialLink)
-            ForgetSettings()
-            WaitForLink()
+                WaitForLink()
             Dim form As Form1 = OpenForm()
             Dim shown As String = ""
             Dim closer As New Timer With {.Interval = 50}
@@ -174,7 +173,6 @@ Public Class DeviceTests
 
     ''' <summary>Opens the window with the serial stand-in connected on the Settings tab.</summary>
     Private Function OpenConnected() As Form1
-        ForgetSettings()
         WaitForLink()
         Dim form As Form1 = OpenForm()
         Connect(form)

@@ -1,5 +1,9 @@
 Public Class StartTests
 
+    Public Sub New()
+        ForgetSettings()
+    End Sub
+
     <Fact>
     Public Sub LoadFillsTheMenusFromTheDataFiles()
         Dim form As Form1 = OpenForm()
