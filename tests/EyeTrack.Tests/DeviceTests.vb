@@ -26,17 +26,13 @@ Public Class DeviceTests
     <Fact>
     Public Sub TivoAddressIsKeptWhenValid()
         Dim form As Form1 = OpenForm()
-        form.TabControl1.SelectedTab = form.TabPage3
-        form.IPTB.Text = "127.0.0.1"
-        form.saveButton.PerformClick()
+        Save(form.TabPage3, form.IPTB, "127.0.0.1", form.saveButton)
         form.Close()
 
         form = OpenForm()
         Try
             Assert.True(PumpUntil(Function() form.IPTB.Text = "127.0.0.1"), form.IPTB.Text)
-            form.TabControl1.SelectedTab = form.TabPage3
-            form.IPTB.Text = "tivo.local"
-            form.saveButton.PerformClick()
+            Save(form.TabPage3, form.IPTB, "tivo.local", form.saveButton)
             Assert.Equal("Invalid IP Address", form.ToolStripStatusLabel3.Text)
             Assert.Equal("127.0.0.1", Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Biivo", "IPAddress", Nothing))
         Finally
@@ -47,18 +43,14 @@ Public Class DeviceTests
     <Fact>
     Public Sub GazeSpeedIsKeptWhenWholeNumber()
         Dim form As Form1 = OpenForm()
-        form.TabControl1.SelectedTab = form.TabPage8
-        form.SpeedTB.Text = "250"
-        form.SpeedSaveButton.PerformClick()
+        Save(form.TabPage8, form.SpeedTB, "250", form.SpeedSaveButton)
         form.Close()
 
         form = OpenForm()
         Try
             Assert.Equal("250", form.SpeedTB.Text)
             Assert.Equal(250, GazeSpeed(form))
-            form.TabControl1.SelectedTab = form.TabPage8
-            form.SpeedTB.Text = "fast"
-            form.SpeedSaveButton.PerformClick()
+            Save(form.TabPage8, form.SpeedTB, "fast", form.SpeedSaveButton)
             Assert.Equal(250, GazeSpeed(form))
             Assert.Equal("250", Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Biivo", "Speed", Nothing))
         Finally
@@ -188,6 +180,13 @@ Public Class DeviceTests
         form.NameCombo.SelectedItem = SerialLink
         form.ConnectButton.PerformClick()
         Assert.True(form.SerialPort1.IsOpen)
+    End Sub
+
+    ''' <summary>Opens a settings tab, as Save only reacts where it can be seen, types and saves.</summary>
+    Private Sub Save(ByVal tab As TabPage, ByVal box As TextBox, ByVal text As String, ByVal saveButton As Button)
+        DirectCast(tab.Parent, TabControl).SelectedTab = tab
+        box.Text = text
+        saveButton.PerformClick()
     End Sub
 
     Private Sub WaitForLink()
