@@ -66,6 +66,7 @@ Partial Public Class Form1
     Public ControlPath5 As String = ""
     Public ControlPath6 As String = ""
     Public ControlCommand As String = ""
+    Public ControlCommandPath As String = "0"
 
     'KEYBOARD VARIABLES
     Public KeyboardCommand As String = ""
@@ -161,15 +162,15 @@ Partial Public Class Form1
 
 
             ' Phrase1.txt holds one "title;path" entry per line, and line N fills button N. Lines
-            ' past the ninth are read but ignored. A line without a ';' makes parts(1) throw,
-            ' which ends the whole read. Buttons filled before that line keep their values and
-            ' later buttons keep their designer text. A missing file is swallowed the same way.
+            ' past the ninth are read but ignored. A line without a ';' gets the path "0", so
+            ' its title is spoken. A missing file is swallowed and the buttons keep their
+            ' designer text.
             Using fileReader As StreamReader = New StreamReader(CurrentPath + "/Phrase1.txt")
                 While Not fileReader.EndOfStream
                     count += 1
 
                     Dim line As String = fileReader.ReadLine()
-                    Dim parts As String() = line.Split(";"c)
+                    Dim parts As String() = (line & ";0").Split(";"c)
                     If count = 1 Then
 
                         Phrases1Button.Text = parts(0) 'gets title

@@ -816,7 +816,12 @@ Partial Public Class Form1
                 SerialPort1.Handshake = IO.Ports.Handshake.None
                 SerialPort1.Encoding = System.Text.Encoding.Default
                 SerialPort1.ReadTimeout = 10000
-                SerialPort1.Open()
+                Try
+                    SerialPort1.Open()
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message)
+                    Exit Sub
+                End Try
 
                 ConnectButton.Text = "Dis-connect"
                 Timer1.Enabled = True

@@ -299,11 +299,9 @@ Partial Public Class Form1
                         Cnt = Cnt + 1
                         Dim line As String = sr.ReadLine()
                         ' Split on ";" keeps any fields after the second, but they are ignored. A
-                        ' line with no ";" (a blank line too) gives a one-element array, so
-                        ' Items(1) throws. That stops loading after this button's text has already
-                        ' changed but before its path has. Every later button keeps its old label
-                        ' and path.
-                        Dim Items() As String = line.Split(";")
+                        ' line with no ";" (a blank line too) gets the path "0", so its button
+                        ' speaks its label.
+                        Dim Items() As String = (line & ";0").Split(";")
                         If Cnt = 1 Then
                             Phrases1Button.Text = Items(0)
                             PhrasesPath1 = Items(1)
@@ -356,7 +354,7 @@ Partial Public Class Form1
                 Do While Not sr.EndOfStream
                     Cnt = Cnt + 1
                     Dim line As String = sr.ReadLine()
-                    Dim Items() As String = line.Split(";")
+                    Dim Items() As String = (line & ";0").Split(";")
                     If Cnt = 1 Then
                         Phrases1Button.Text = Items(0)
                         PhrasesPath1 = Items(1)
@@ -404,7 +402,7 @@ Partial Public Class Form1
                 Do While Not sr.EndOfStream
                     Cnt = Cnt + 1
                     Dim line As String = sr.ReadLine()
-                    Dim Items() As String = line.Split(";")
+                    Dim Items() As String = (line & ";0").Split(";")
                     If Cnt = 1 Then
                         Phrases1Button.Text = Items(0)
                         PhrasesPath1 = Items(1)
@@ -452,7 +450,7 @@ Partial Public Class Form1
                 Do While Not sr.EndOfStream
                     Cnt = Cnt + 1
                     Dim line As String = sr.ReadLine()
-                    Dim Items() As String = line.Split(";")
+                    Dim Items() As String = (line & ";0").Split(";")
                     If Cnt = 1 Then
                         Phrases1Button.Text = Items(0)
                         PhrasesPath1 = Items(1)
@@ -500,7 +498,7 @@ Partial Public Class Form1
                 Do While Not sr.EndOfStream
                     Cnt = Cnt + 1
                     Dim line As String = sr.ReadLine()
-                    Dim Items() As String = line.Split(";")
+                    Dim Items() As String = (line & ";0").Split(";")
                     If Cnt = 1 Then
                         Phrases1Button.Text = Items(0)
                         PhrasesPath1 = Items(1)
@@ -548,7 +546,7 @@ Partial Public Class Form1
                 Do While Not sr.EndOfStream
                     Cnt = Cnt + 1
                     Dim line As String = sr.ReadLine()
-                    Dim Items() As String = line.Split(";")
+                    Dim Items() As String = (line & ";0").Split(";")
                     If Cnt = 1 Then
                         Phrases1Button.Text = Items(0)
                         PhrasesPath1 = Items(1)
@@ -596,7 +594,7 @@ Partial Public Class Form1
                 Do While Not sr.EndOfStream
                     Cnt = Cnt + 1
                     Dim line As String = sr.ReadLine()
-                    Dim Items() As String = line.Split(";")
+                    Dim Items() As String = (line & ";0").Split(";")
                     If Cnt = 1 Then
                         Phrases1Button.Text = Items(0)
                         PhrasesPath1 = Items(1)

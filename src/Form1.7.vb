@@ -447,9 +447,8 @@ Partial Public Class Form1
                 Dim line As String
                 Dim ControlFile As String = My.Application.Info.DirectoryPath
 
-                ' Lines here need only "label;value", and a third field is ignored. The
-                ' ControlPath values stay as the previous category left them, and ControlPath1
-                ' still steers Go between speech and a clip.
+                ' Lines here need only "label;value", and a third field is ignored. Every
+                ' ControlPath is set to "0", so Go speaks these values.
                 Using sr As StreamReader = New StreamReader(ControlFile & "/ControlOther.txt")
                     While (Not sr.EndOfStream)
                         counter = counter + 1
@@ -459,21 +458,27 @@ Partial Public Class Form1
                         If (counter = 1) Then
                             Control1Button.Text = words(0)
                             ControlVal1 = words(1)
+                            ControlPath1 = "0"
                         ElseIf (counter = 2) Then
                             Control2Button.Text = words(0)
                             ControlVal2 = words(1)
+                            ControlPath2 = "0"
                         ElseIf (counter = 3) Then
                             Control3Button.Text = words(0)
                             ControlVal3 = words(1)
+                            ControlPath3 = "0"
                         ElseIf (counter = 4) Then
                             Control4Button.Text = words(0)
                             ControlVal4 = words(1)
+                            ControlPath4 = "0"
                         ElseIf (counter = 5) Then
                             Control5Button.Text = words(0)
                             ControlVal5 = words(1)
+                            ControlPath5 = "0"
                         ElseIf (counter = 6) Then
                             Control6Button.Text = words(0)
                             ControlVal6 = words(1)
+                            ControlPath6 = "0"
                         End If
                     End While
                 End Using
@@ -488,10 +493,11 @@ Partial Public Class Form1
 
     Private Sub Control1Button_Click(sender As Object, e As EventArgs) Handles Control1Button.Click
         Try
-            ' Selecting only stores the value, and nothing is spoken until ControlGoButton is
-            ' pressed. The value is the second field of the matching line in the category file
-            ' loaded last.
+            ' Selecting only stores the value and path, and nothing is spoken until
+            ' ControlGoButton is pressed. The value is the second field of the matching line in
+            ' the category file loaded last.
             ControlCommand = ControlVal1
+            ControlCommandPath = ControlPath1
         Catch ex As Exception
         End Try
     End Sub
@@ -499,6 +505,7 @@ Partial Public Class Form1
     Private Sub Control2Button_Click(sender As Object, e As EventArgs) Handles Control2Button.Click
         Try
             ControlCommand = ControlVal2
+            ControlCommandPath = ControlPath2
         Catch ex As Exception
         End Try
     End Sub
@@ -506,6 +513,7 @@ Partial Public Class Form1
     Private Sub Control3Button_Click(sender As Object, e As EventArgs) Handles Control3Button.Click
         Try
             ControlCommand = ControlVal3
+            ControlCommandPath = ControlPath3
         Catch ex As Exception
         End Try
     End Sub
@@ -513,6 +521,7 @@ Partial Public Class Form1
     Private Sub Control4Button_Click(sender As Object, e As EventArgs) Handles Control4Button.Click
         Try
             ControlCommand = ControlVal4
+            ControlCommandPath = ControlPath4
         Catch ex As Exception
         End Try
     End Sub
@@ -520,6 +529,7 @@ Partial Public Class Form1
     Private Sub Control5Button_Click(sender As Object, e As EventArgs) Handles Control5Button.Click
         Try
             ControlCommand = ControlVal5
+            ControlCommandPath = ControlPath5
         Catch ex As Exception
         End Try
     End Sub
@@ -527,6 +537,7 @@ Partial Public Class Form1
     Private Sub Control6Button_Click(sender As Object, e As EventArgs) Handles Control6Button.Click
         Try
             ControlCommand = ControlVal6
+            ControlCommandPath = ControlPath6
         Catch ex As Exception
         End Try
     End Sub
@@ -534,16 +545,18 @@ Partial Public Class Form1
     Private Sub ControlStopButton_Click(sender As Object, e As EventArgs) Handles ControlStopButton.Click
         Try
             ' The fixed command text starts with the smart speaker's wake word. It is spoken only
-            ' through Go, and only while ControlPath1 is "0".
+            ' through Go.
             ControlCommand = "Alexa, stop."
+            ControlCommandPath = "0"
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub ControlVolUpButton_Click(sender As Object, e As EventArgs) Handles ControlVolUpButton.Click
         Try
-            ' Like the stop command, this is spoken only through Go while ControlPath1 is "0".
+            ' Like the stop command, this is spoken only through Go.
             ControlCommand = "Alexa, turn the volume up."
+            ControlCommandPath = "0"
         Catch ex As Exception
         End Try
     End Sub
@@ -551,6 +564,7 @@ Partial Public Class Form1
     Private Sub ControlVolDownButton_Click(sender As Object, e As EventArgs) Handles ControlVolDownButton.Click
         Try
             ControlCommand = "Alexa, turn the volume down."
+            ControlCommandPath = "0"
         Catch ex As Exception
         End Try
     End Sub
@@ -559,6 +573,7 @@ Partial Public Class Form1
         Try
             ' Yes and No replace any pending ControlCommand rather than adding to it.
             ControlCommand = "Yes."
+            ControlCommandPath = "0"
         Catch ex As Exception
         End Try
     End Sub
@@ -566,6 +581,7 @@ Partial Public Class Form1
     Private Sub ControlNoButton_Click(sender As Object, e As EventArgs) Handles ControlNoButton.Click
         Try
             ControlCommand = "No."
+            ControlCommandPath = "0"
         Catch ex As Exception
         End Try
     End Sub
@@ -573,21 +589,19 @@ Partial Public Class Form1
     Private Sub ControlGoButton_Click(sender As Object, e As EventArgs) Handles ControlGoButton.Click
         Try
             ' The choice between speaking and playing, and the clip name, both come from
-            ' ControlPath1, whichever of the six control buttons set ControlCommand. In Visual
-            ' Basic a Nothing string compares as an empty string, not "0", so before any category
-            ' has loaded this takes the clip branch.
-            If (ControlPath1 = "0") Then
+            ' ControlCommandPath, the path of the button that set ControlCommand.
+            If (ControlCommandPath = "0") Then
 
                 speechtts.Speak(ControlCommand)
                 ControlCommand = ""
             Else
-                My.Computer.Audio.Play(System.AppDomain.CurrentDomain.BaseDirectory + "\Sounds\" + ControlPath1)
+                My.Computer.Audio.Play(System.AppDomain.CurrentDomain.BaseDirectory + "\Sounds\" + ControlCommandPath)
 
                 ' This line runs only if Play returned without throwing. A clip that fails leaves
-                ' ControlPath1 unchanged, so each later Go retries the same clip. After a clip
-                ' that plays, the next Go speaks ControlCommand, which is not cleared on this
+                ' ControlCommandPath unchanged, so each later Go retries the same clip. After a
+                ' clip that plays, the next Go speaks ControlCommand, which is not cleared on this
                 ' branch.
-                ControlPath1 = "0"
+                ControlCommandPath = "0"
             End If
         Catch ex As Exception
         End Try

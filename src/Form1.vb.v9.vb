@@ -133,7 +133,7 @@ Partial Public Class Form1
 
                 ' GazeBrowser opens the home page, so it comes first and the typed address
                 ' replaces it.
-                If s.Length > s.Replace("http://", "").Length Then
+                If s.Length > s.Replace("http://", "").Replace("https://", "").Length Then
                     GazeBrowser()
                     WebBrowser1.Navigate(s)
                     TabControl1.SelectedTab = TabPage13

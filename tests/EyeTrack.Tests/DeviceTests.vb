@@ -135,32 +135,35 @@ Public Class DeviceTests
         Using device As New StandIn("serial-device.sh", SerialLink)
                 WaitForLink()
             Dim form As Form1 = OpenForm()
-            Dim shown As String = ""
-            Dim closer As New Timer With {.Interval = 50}
-            AddHandler closer.Tick,
-                Sub()
-                    For Each dialog As Form In Application.OpenForms.Cast(Of Form).ToList()
-                        If dialog IsNot form Then
-                            shown = String.Join("|", dialog.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-                                Where(Function(field) field.FieldType Is GetType(String)).Select(Function(field) CStr(field.GetValue(dialog))))
-                            dialog.Close()
-                        End If
-                    Next
-                End Sub
             Try
                 Dwell(form.TivoButton, 700)
                 Dwell(form.MainButton, 600)
                 Connect(form)
                 device.Type("]")
                 Threading.Thread.Sleep(300)
-                closer.Start()
-                Assert.True(PumpUntil(Function() shown <> ""))
-                Assert.Contains("Tivo Button", shown)
+                Assert.Contains("Tivo Button", DialogTextDuring(form, Sub() Pump(0)))
             Finally
-                closer.Dispose()
                 form.Close()
             End Try
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub ConnectToAPortThatIsGoneSaysWhyAndStaysDisconnected()
+        Dim form As Form1
+        Using device As New StandIn("serial-device.sh", SerialLink)
+            WaitForLink()
+            form = OpenForm()
+            form.TabControl1.SelectedTab = form.TabPage8
+            form.NameCombo.SelectedItem = SerialLink
+        End Using
+        Try
+            Assert.NotEqual("", DialogTextDuring(form, Sub() form.ConnectButton.PerformClick()))
+            Assert.Equal("Connect", form.ConnectButton.Text)
+            Assert.False(form.Timer1.Enabled)
+        Finally
+            form.Close()
+        End Try
     End Sub
 
     ''' <summary>Opens the window with the serial stand-in connected on the Settings tab.</summary>

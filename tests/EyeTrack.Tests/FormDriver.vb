@@ -45,6 +45,27 @@ Friend Module FormDriver
         Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("Biivo", False)
     End Sub
 
+    ''' <summary>Runs the action and returns the text of the message box it leads to, closed.</summary>
+    Friend Function DialogTextDuring(ByVal form As Form1, ByVal action As Action) As String
+        Dim shown As String = ""
+        Using closer As New Timer With {.Interval = 50}
+            AddHandler closer.Tick,
+                Sub()
+                    For Each dialog As Form In Application.OpenForms.Cast(Of Form).ToList()
+                        If dialog IsNot form Then
+                            shown = String.Join("|", dialog.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                                Where(Function(field) field.FieldType Is GetType(String)).Select(Function(field) CStr(field.GetValue(dialog))))
+                            dialog.Close()
+                        End If
+                    Next
+                End Sub
+            closer.Start()
+            action()
+            PumpUntil(Function() shown <> "")
+        End Using
+        Return shown
+    End Function
+
     ''' <summary>Collects what the speech stand-in says while the action runs.</summary>
     Friend Function SpeechDuring(ByVal action As Action) As String
         Dim original As IO.TextWriter = Console.Out

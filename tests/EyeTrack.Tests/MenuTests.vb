@@ -7,8 +7,12 @@ Public Class MenuTests
 
     <Fact>
     Public Sub PhraseCategoryFillsNineButtonsAndGoSpeaksOrPlays()
+        Dim file As String = DataFile("Phrase1.txt")
+        Dim shipped As String = IO.File.ReadAllText(file)
+        IO.File.WriteAllLines(file, IO.File.ReadAllLines(file).Take(8).Concat({"Water"}))
         Dim form As Form1 = OpenForm()
         Try
+            Assert.Equal("0", form.PhrasesPath9)
             form.SpeakButton.PerformClick()
             form.PhrasesOtherButton.PerformClick()
             Assert.Equal("Yes", form.Phrases1Button.Text)
@@ -23,13 +27,20 @@ Public Class MenuTests
             Assert.Equal("", SpeechDuring(Sub() form.PhrasesGoButton.PerformClick()))
             Assert.Equal("0", form.PhrasesCommandPath)
             Assert.Equal("Phrases9", form.PhrasesCommand)
+
+            form.PhrasesBathroomButton.PerformClick()
+            form.Phrases9Button.PerformClick()
+            Assert.Contains("speech: Water", SpeechDuring(Sub() form.PhrasesGoButton.PerformClick()))
         Finally
+            IO.File.WriteAllText(file, shipped)
             form.Close()
         End Try
     End Sub
 
     <Fact>
     Public Sub ToolsCategoryFillsSixButtonsAndGoSpeaksTheCommand()
+        Dim file As String = DataFile("ControlNews.txt")
+        Dim shipped As String = IO.File.ReadAllText(file)
         Dim form As Form1 = OpenForm()
         Try
             form.ToolsButton.PerformClick()
@@ -38,14 +49,31 @@ Public Class MenuTests
             Assert.Equal("Next Song", form.Control6Button.Text)
             form.Control2Button.PerformClick()
             Assert.Contains("speech: Alexa, play classical music.", SpeechDuring(Sub() form.ControlGoButton.PerformClick()))
+
+            ' Go plays the clip of the button picked, each time, and speaks the others.
+            IO.File.WriteAllText(file, "One;Alexa, one.;thankyou.wav" & vbLf & "Two;Alexa, two.;0" & vbLf)
+            form.ControlNewsButton.PerformClick()
+            form.Control2Button.PerformClick()
+            Assert.Contains("speech: Alexa, two.", SpeechDuring(Sub() form.ControlGoButton.PerformClick()))
+            For Each attempt As Integer In {1, 2}
+                form.Control1Button.PerformClick()
+                Assert.Equal("", SpeechDuring(Sub() form.ControlGoButton.PerformClick()))
+            Next
+            form.Control1Button.PerformClick()
+            form.ControlStopButton.PerformClick()
+            Assert.Contains("speech: Alexa, stop.", SpeechDuring(Sub() form.ControlGoButton.PerformClick()))
+            form.ControlOtherButton.PerformClick()
+            form.Control1Button.PerformClick()
+            Assert.Contains("speech: Alexa, help.", SpeechDuring(Sub() form.ControlGoButton.PerformClick()))
         Finally
+            IO.File.WriteAllText(file, shipped)
             form.Close()
         End Try
     End Sub
 
     <Fact>
     Public Sub LineWithoutItsFieldsStopsTheLoadKeepingTheLinesBefore()
-        Dim file As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Form1).Assembly.Location), "ControlFun.txt")
+        Dim file As String = DataFile("ControlFun.txt")
         Dim shipped As String = IO.File.ReadAllText(file)
         Dim form As Form1 = OpenForm()
         Try
@@ -114,5 +142,10 @@ Public Class MenuTests
             form.Close()
         End Try
     End Sub
+
+    ''' <summary>A data file beside the program, which a test may rewrite and then restores.</summary>
+    Private Function DataFile(ByVal name As String) As String
+        Return IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Form1).Assembly.Location), name)
+    End Function
 
 End Class
