@@ -50,7 +50,7 @@ Partial Public Class Form1
 
         End Try
     End Sub
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles HomeButton.Click
+    Private Sub HomeButton_Click(sender As Object, e As EventArgs) Handles HomeButton.Click
         Try
             AudioOn = True
             TabControl1.SelectedTab = TabPage1

@@ -130,14 +130,14 @@ Partial Public Class Form1
                 Dim ControlList = New List(Of String)
                 Dim counter As Integer = 0
                 Dim line As String
-                Dim ControlFile As String = My.Application.Info.DirectoryPath
+                Dim ControlFolder As String = My.Application.Info.DirectoryPath
 
                 ' Each line is "label;value;path". The label goes on the button, the value is what
                 ' Go speaks, and the path is "0" for speech or a clip file name under Sounds. For
                 ' example, "Lights;Turn on the lights;0" gives Control1Button the text "Lights"
                 ' and a spoken command. StreamReader reads UTF-8 unless a byte order mark says
                 ' otherwise.
-                Using sr As StreamReader = New StreamReader(ControlFile & "/ControlUtilities.txt")
+                Using sr As StreamReader = New StreamReader(ControlFolder & "/ControlUtilities.txt")
                     While (Not sr.EndOfStream)
                         counter = counter + 1
                         line = sr.ReadLine()
@@ -189,10 +189,10 @@ Partial Public Class Form1
                 Dim ControlList = New List(Of String)
                 Dim counter As Integer = 0
                 Dim line As String
-                Dim ControlFile As String = My.Application.Info.DirectoryPath
+                Dim ControlFolder As String = My.Application.Info.DirectoryPath
 
                 ' Same line format, six-line limit and error behaviour as ControlUtilities.txt.
-                Using sr As StreamReader = New StreamReader(ControlFile & "/ControlMusic.txt")
+                Using sr As StreamReader = New StreamReader(ControlFolder & "/ControlMusic.txt")
                     While (Not sr.EndOfStream)
                         counter = counter + 1
                         line = sr.ReadLine()
@@ -240,10 +240,10 @@ Partial Public Class Form1
                 Dim ControlList = New List(Of String)
                 Dim counter As Integer = 0
                 Dim line As String
-                Dim ControlFile As String = My.Application.Info.DirectoryPath
+                Dim ControlFolder As String = My.Application.Info.DirectoryPath
 
                 ' Same line format, six-line limit and error behaviour as ControlUtilities.txt.
-                Using sr As StreamReader = New StreamReader(ControlFile & "/ControlFun.txt")
+                Using sr As StreamReader = New StreamReader(ControlFolder & "/ControlFun.txt")
                     While (Not sr.EndOfStream)
                         counter = counter + 1
                         line = sr.ReadLine()
@@ -295,10 +295,10 @@ Partial Public Class Form1
             Dim ControlList = New List(Of String)
             Dim counter As Integer = 0
             Dim line As String
-            Dim ControlFile As String = My.Application.Info.DirectoryPath
+            Dim ControlFolder As String = My.Application.Info.DirectoryPath
 
             ' Same line format, six-line limit and error behaviour as ControlUtilities.txt.
-            Using sr As StreamReader = New StreamReader(ControlFile & "/ControlNews.txt")
+            Using sr As StreamReader = New StreamReader(ControlFolder & "/ControlNews.txt")
                 While (Not sr.EndOfStream)
                     counter = counter + 1
                     line = sr.ReadLine()
@@ -343,10 +343,10 @@ Partial Public Class Form1
                 Dim ControlList = New List(Of String)
                 Dim counter As Integer = 0
                 Dim line As String
-                Dim ControlFile As String = My.Application.Info.DirectoryPath
+                Dim ControlFolder As String = My.Application.Info.DirectoryPath
 
                 ' Same line format, six-line limit and error behaviour as ControlUtilities.txt.
-                Using sr As StreamReader = New StreamReader(ControlFile & "/ControlCommunicate.txt")
+                Using sr As StreamReader = New StreamReader(ControlFolder & "/ControlCommunicate.txt")
                     While (Not sr.EndOfStream)
                         counter = counter + 1
                         line = sr.ReadLine()
@@ -394,10 +394,10 @@ Partial Public Class Form1
                 Dim ControlList = New List(Of String)
                 Dim counter As Integer = 0
                 Dim line As String
-                Dim ControlFile As String = My.Application.Info.DirectoryPath
+                Dim ControlFolder As String = My.Application.Info.DirectoryPath
 
                 ' Same line format, six-line limit and error behaviour as ControlUtilities.txt.
-                Using sr As StreamReader = New StreamReader(ControlFile & "/ControlControl.txt")
+                Using sr As StreamReader = New StreamReader(ControlFolder & "/ControlControl.txt")
                     While (Not sr.EndOfStream)
                         counter = counter + 1
                         line = sr.ReadLine()
@@ -445,11 +445,11 @@ Partial Public Class Form1
                 Dim ControlList = New List(Of String)
                 Dim counter As Integer = 0
                 Dim line As String
-                Dim ControlFile As String = My.Application.Info.DirectoryPath
+                Dim ControlFolder As String = My.Application.Info.DirectoryPath
 
                 ' Lines here need only "label;value", and a third field is ignored. Every
                 ' ControlPath is set to "0", so Go speaks these values.
-                Using sr As StreamReader = New StreamReader(ControlFile & "/ControlOther.txt")
+                Using sr As StreamReader = New StreamReader(ControlFolder & "/ControlOther.txt")
                     While (Not sr.EndOfStream)
                         counter = counter + 1
                         line = sr.ReadLine()

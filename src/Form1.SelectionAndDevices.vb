@@ -429,19 +429,18 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub SaveIPAddress(ByVal SearchIP As String)
+    Private Sub SaveIPAddress(ByVal Address As String)
 
         Try
 
-            If SearchIP <> "" Then
-                Dim strIP As String = SearchIP
+            If Address <> "" Then
                 Dim result As Net.IPAddress
                 ' Only a literal IP address is stored. A host name fails TryParse, and empty input
                 ' is ignored without a message.
-                Dim isValid As Boolean = Net.IPAddress.TryParse(strIP, result)
+                Dim isValid As Boolean = Net.IPAddress.TryParse(Address, result)
 
                 If isValid Then
-                    My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Biivo", "IPAddress", SearchIP, RegistryValueKind.String)
+                    My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Biivo", "IPAddress", Address, RegistryValueKind.String)
                 Else
 
                     ToolStripStatusLabel3.Text = "Invalid IP Address"
@@ -575,13 +574,13 @@ Partial Public Class Form1
 
                         Using sr As StreamReader = New StreamReader(path + "/KeyboardWords.txt")
                             Do While sr.EndOfStream = False
-                                Dim tempString As String = sr.ReadLine
+                                Dim word As String = sr.ReadLine
 
-                                Dim tempString2 As String = tempString
+                                Dim wordStart As String = word
 
                                 Try
-                                    If tempString.Length >= totalLength Then
-                                        tempString2 = Strings.Left(tempString, totalLength)
+                                    If word.Length >= totalLength Then
+                                        wordStart = Strings.Left(word, totalLength)
 
                                     End If
                                 Catch ex As Exception
@@ -600,46 +599,46 @@ Partial Public Class Form1
                                         ' typing "hel" matches "hello" but not "shell", whose
                                         ' first three letters are "she". A line shorter than the
                                         ' typed word cannot match.
-                                        If tempString2.Length > tempString2.Replace(searchText, "").Length Then
+                                        If wordStart.Length > wordStart.Replace(searchText, "").Length Then
                                             ' It contains
-                                            KeyboardWord1Button.Text = tempString
+                                            KeyboardWord1Button.Text = word
                                             counter = counter + 1
                                             KeyboardWord1Button.Visible = True
 
                                         End If
 
                                     ElseIf counter = 2 Then
-                                        If tempString2.Length > tempString2.Replace(searchText, "").Length Then
+                                        If wordStart.Length > wordStart.Replace(searchText, "").Length Then
                                             ' It contains
-                                            KeyboardWord2Button.Text = tempString
+                                            KeyboardWord2Button.Text = word
                                             counter = counter + 1
                                             KeyboardWord2Button.Visible = True
                                         End If
                                     ElseIf counter = 3 Then
-                                        If tempString2.Length > tempString2.Replace(searchText, "").Length Then
+                                        If wordStart.Length > wordStart.Replace(searchText, "").Length Then
                                             ' It contains
-                                            KeyboardWord3Button.Text = tempString
+                                            KeyboardWord3Button.Text = word
                                             counter = counter + 1
                                             KeyboardWord3Button.Visible = True
                                         End If
                                     ElseIf counter = 4 Then
-                                        If tempString2.Length > tempString2.Replace(searchText, "").Length Then
+                                        If wordStart.Length > wordStart.Replace(searchText, "").Length Then
                                             ' It contains
-                                            KeyboardWord4Button.Text = tempString
+                                            KeyboardWord4Button.Text = word
                                             counter = counter + 1
                                             KeyboardWord4Button.Visible = True
                                         End If
                                     ElseIf counter = 5 Then
-                                        If tempString2.Length > tempString2.Replace(searchText, "").Length Then
+                                        If wordStart.Length > wordStart.Replace(searchText, "").Length Then
                                             ' It contains
-                                            KeyboardWord5Button.Text = tempString
+                                            KeyboardWord5Button.Text = word
                                             counter = counter + 1
                                             KeyboardWord5Button.Visible = True
                                         End If
                                     ElseIf counter = 6 Then
-                                        If tempString2.Length > tempString2.Replace(searchText, "").Length Then
+                                        If wordStart.Length > wordStart.Replace(searchText, "").Length Then
                                             ' It contains
-                                            KeyboardWord6Button.Text = tempString
+                                            KeyboardWord6Button.Text = word
                                             counter = counter + 1
                                             KeyboardWord6Button.Visible = True
                                         End If
@@ -738,7 +737,7 @@ Partial Public Class Form1
 
 #End Region
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles GoButton.Click
+    Private Sub GoButton_Click(sender As Object, e As EventArgs) Handles GoButton.Click
         Try
             If AudioOn = True Then
                 ' Speak is synchronous, so the announcement finishes before the command is sent.
@@ -788,7 +787,7 @@ Partial Public Class Form1
         SaveIPAddress(IPTB.Text)
     End Sub
 
-    Private Sub NameCombox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles NameCombo.SelectedIndexChanged
+    Private Sub NameCombo_SelectedIndexChanged(sender As Object, e As EventArgs) Handles NameCombo.SelectedIndexChanged
 
         ' A cleared selection is Nothing, which VB compares equal to "", so comPORT keeps its last
         ' value.
@@ -800,7 +799,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ConnectButton_Click_1(sender As Object, e As EventArgs) Handles ConnectButton.Click
+    Private Sub ConnectButton_Click(sender As Object, e As EventArgs) Handles ConnectButton.Click
 
         ' Only the exact text "Connect" means disconnected. "Disconnect" and "Dis-connect" both
         ' count as connected.

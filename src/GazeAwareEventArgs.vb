@@ -1,7 +1,7 @@
 Public NotInheritable Class GazeAwareEventArgs
     Inherits EventArgs
-    Public Sub New(ByVal hasGaze__1 As Boolean)
-        Me.HasGaze = hasGaze__1
+    Public Sub New(ByVal hasGaze As Boolean)
+        Me.HasGaze = hasGaze
     End Sub
 
     ''' <summary>
