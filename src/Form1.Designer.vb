@@ -336,7 +336,7 @@ Partial Class Form1
         'KeyboardWord4Button
         '
         Me.KeyboardWord4Button.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.KeyboardWord4Button.Location = New System.Drawing.Point(TitleHeight, 494)
+        Me.KeyboardWord4Button.Location = New System.Drawing.Point(30, 494)
         Me.KeyboardWord4Button.Name = "KeyboardWord4Button"
         Me.KeyboardWord4Button.Size = New System.Drawing.Size(228, 40)
         Me.KeyboardWord4Button.TabIndex = 90
@@ -366,7 +366,7 @@ Partial Class Form1
         'KeyboardWord1Button
         '
         Me.KeyboardWord1Button.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.KeyboardWord1Button.Location = New System.Drawing.Point(TitleHeight, 399)
+        Me.KeyboardWord1Button.Location = New System.Drawing.Point(30, 399)
         Me.KeyboardWord1Button.Name = "KeyboardWord1Button"
         Me.KeyboardWord1Button.Size = New System.Drawing.Size(228, 40)
         Me.KeyboardWord1Button.TabIndex = 87
@@ -420,7 +420,7 @@ Partial Class Form1
         'KeyboardTB
         '
         Me.KeyboardTB.Font = New System.Drawing.Font("Microsoft Sans Serif", 16.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.KeyboardTB.Location = New System.Drawing.Point(TitleHeight, 27)
+        Me.KeyboardTB.Location = New System.Drawing.Point(30, 27)
         Me.KeyboardTB.Name = "KeyboardTB"
         Me.KeyboardTB.Size = New System.Drawing.Size(653, 32)
         Me.KeyboardTB.TabIndex = 82
@@ -960,7 +960,7 @@ Partial Class Form1
         Me.SixButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.SixButton.Location = New System.Drawing.Point(1018, 148)
         Me.SixButton.Name = "SixButton"
-        Me.SixButton.Size = New System.Drawing.Size(34, TitleHeight)
+        Me.SixButton.Size = New System.Drawing.Size(34, 30)
         Me.SixButton.TabIndex = 121
         Me.SixButton.UseVisualStyleBackColor = True
         '
@@ -1186,7 +1186,7 @@ Partial Class Form1
         Me.ZoomButton.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
         Me.ZoomButton.FlatAppearance.BorderSize = 0
         Me.ZoomButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.ZoomButton.Location = New System.Drawing.Point(TitleHeight, 241)
+        Me.ZoomButton.Location = New System.Drawing.Point(30, 241)
         Me.ZoomButton.Name = "ZoomButton"
         Me.ZoomButton.Size = New System.Drawing.Size(42, 39)
         Me.ZoomButton.TabIndex = 102

@@ -20,11 +20,6 @@ Partial Public Class Form1
     ''' cannot be used after clientS is closed or replaced.
     ''' </summary>
     Dim streamS As NetworkStream
-    ''' <summary>
-    ''' A Const is copied into each use when the code is built, so any change takes effect only
-    ''' after a rebuild.
-    ''' </summary>
-    Private Const TitleHeight As Integer = 30
 
 
     'Required by the Windows Form Designer
