@@ -158,101 +158,52 @@ Partial Public Class Form1
 
                 Dim word As String
                 word = KeyboardTB.Text
-                Dim letters As Integer
-                letters = word.Length
-                ' On empty text the length is -1, and Strings.Left throws for a negative length.
-                ' The Catch below then leaves the text unchanged and the "Back" command stays
-                ' stored.
-                KeyboardTB.Text = Strings.Left(word, letters - 1)
+                ' On empty text the length is 0, and Strings.Left throws for the length -1. The
+                ' Catch below then leaves the text unchanged and the "Back" command stays stored.
+                KeyboardTB.Text = Strings.Left(word, word.Length - 1)
             ElseIf KeyboardCommand = "Phone" Then
 
                 Dim myword As String
                 myword = KeyboardTB.Text
-                Dim mylength As Integer
-                mylength = myword.Length
-                Dim i As Integer = 0
                 ' Sends the text one character at a time with 200 ms between characters. The sleep
                 ' runs on the UI thread, so 11 digits freeze the form for about 2.2 seconds. If
                 ' Write throws, for example on a closed port, the remaining characters are not
                 ' sent.
-                For i = 0 To mylength - 1 Step 1
-                    Dim mychararraybak As String = CStr(myword.Chars(i))
-                    SerialPort1.Write(mychararraybak)
+                For i As Integer = 0 To myword.Length - 1
+                    SerialPort1.Write(CStr(myword.Chars(i)))
                     System.Threading.Thread.Sleep(200)
                 Next
 
             ElseIf KeyboardCommand = "Word1" Then
-                Dim e4 As String
-                e4 = ""
-                e4 = KeyboardTB.Text
-                e4 = e4.Trim()
-                e4 = e4.Split(" "c).Last
+                Dim lastWord As String = KeyboardTB.Text.Trim().Split(" "c).Last
                 ' This string is trimmed the same way as the word above, so the Substring cut
                 ' lines up with the end of that word.
-                Dim s4 As String = KeyboardTB.Text.Trim()
-                Dim w4 As String = KeyboardWord1Button.Text
-                Dim len4 As Integer = e4.Length
-                s4 = s4.Substring(0, s4.Length - len4) + w4 + " "
-                KeyboardTB.Text = s4
+                Dim typed As String = KeyboardTB.Text.Trim()
+                KeyboardTB.Text = typed.Substring(0, typed.Length - lastWord.Length) + KeyboardWord1Button.Text + " "
 
             ElseIf KeyboardCommand = "Word2" Then
 
-                Dim e4a As String
-                e4a = ""
-                e4a = KeyboardTB.Text
-                e4a = e4a.Trim()
-                e4a = e4a.Split(" "c).Last
-                Dim s4a As String = KeyboardTB.Text.Trim()
-                Dim w4a As String = KeyboardWord2Button.Text
-                Dim len4a As Integer = e4a.Length
-                s4a = s4a.Substring(0, s4a.Length - len4a) + w4a + " "
-                KeyboardTB.Text = s4a
+                Dim lastWord As String = KeyboardTB.Text.Trim().Split(" "c).Last
+                Dim typed As String = KeyboardTB.Text.Trim()
+                KeyboardTB.Text = typed.Substring(0, typed.Length - lastWord.Length) + KeyboardWord2Button.Text + " "
             Else
 
                 If KeyboardCommand = "Word3" Then
-                    Dim e4a As String
-                    e4a = ""
-                    e4a = KeyboardTB.Text
-                    e4a = e4a.Trim()
-                    e4a = e4a.Split(" "c).Last
-                    Dim s4a As String = KeyboardTB.Text.Trim()
-                    Dim w4a As String = KeyboardWord3Button.Text
-                    Dim len4a As Integer = e4a.Length
-                    s4a = s4a.Substring(0, s4a.Length - len4a) + w4a + " "
-                    KeyboardTB.Text = s4a
+                    Dim lastWord As String = KeyboardTB.Text.Trim().Split(" "c).Last
+                    Dim typed As String = KeyboardTB.Text.Trim()
+                    KeyboardTB.Text = typed.Substring(0, typed.Length - lastWord.Length) + KeyboardWord3Button.Text + " "
                 ElseIf KeyboardCommand = "Word4" Then
-                    Dim e4a As String
-                    e4a = ""
-                    e4a = KeyboardTB.Text
-                    e4a = e4a.Trim()
-                    e4a = e4a.Split(" "c).Last
-                    Dim s4a As String = KeyboardTB.Text.Trim()
-                    Dim w4a As String = KeyboardWord4Button.Text
-                    Dim len4a As Integer = e4a.Length
-                    s4a = s4a.Substring(0, s4a.Length - len4a) + w4a + " "
-                    KeyboardTB.Text = s4a
+                    Dim lastWord As String = KeyboardTB.Text.Trim().Split(" "c).Last
+                    Dim typed As String = KeyboardTB.Text.Trim()
+                    KeyboardTB.Text = typed.Substring(0, typed.Length - lastWord.Length) + KeyboardWord4Button.Text + " "
                 ElseIf KeyboardCommand = "Word5" Then
-                    Dim e4a As String
-                    e4a = ""
-                    e4a = KeyboardTB.Text
-                    e4a = e4a.Trim()
-                    e4a = e4a.Split(" "c).Last
-                    Dim s4a As String = KeyboardTB.Text.Trim()
-                    Dim w4a As String = KeyboardWord5Button.Text
-                    Dim len4a As Integer = e4a.Length
-                    s4a = s4a.Substring(0, s4a.Length - len4a) + w4a + " "
-                    KeyboardTB.Text = s4a
+                    Dim lastWord As String = KeyboardTB.Text.Trim().Split(" "c).Last
+                    Dim typed As String = KeyboardTB.Text.Trim()
+                    KeyboardTB.Text = typed.Substring(0, typed.Length - lastWord.Length) + KeyboardWord5Button.Text + " "
                 ElseIf KeyboardCommand = "Word6" Then
-                    Dim e4a As String
-                    e4a = ""
-                    e4a = KeyboardTB.Text
-                    e4a = e4a.Trim()
-                    e4a = e4a.Split(" "c).Last
-                    Dim s4a As String = KeyboardTB.Text.Trim()
-                    Dim w4a As String = KeyboardWord6Button.Text
-                    Dim len4a As Integer = e4a.Length
-                    s4a = s4a.Substring(0, s4a.Length - len4a) + w4a + " "
-                    KeyboardTB.Text = s4a
+                    Dim lastWord As String = KeyboardTB.Text.Trim().Split(" "c).Last
+                    Dim typed As String = KeyboardTB.Text.Trim()
+                    KeyboardTB.Text = typed.Substring(0, typed.Length - lastWord.Length) + KeyboardWord6Button.Text + " "
                 End If
             End If
             ' This reset makes each stored command run once per Go. It sits inside the Try, so if
@@ -557,7 +508,6 @@ Partial Public Class Form1
                 ' Go with no stored command clicks the focused element. This is the element
                 ' reached by scanning or by the Tab button.
                 BrowserCommand = ""
-                Dim p As New Point(25, 25)
                 ' If nothing is focused, ActiveElement can be Nothing. The click then throws and
                 ' is swallowed.
                 Dim el As HtmlElement = WebBrowser1.Document.ActiveElement

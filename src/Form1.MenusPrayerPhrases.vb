@@ -169,27 +169,17 @@ Partial Public Class Form1
             ' until this Go button is pressed. A choice that matches none of these branches sends
             ' nothing but is still cleared below.
             If IphoneCommand = "MOVESELECT" Then
-                Dim iphone3 As String
-                iphone3 = "`"
-                SerialPort1.Write(iphone3)
+                SerialPort1.Write("`")
             ElseIf IphoneCommand = "SELECT" Then
-                Dim iphone2 As String
-                iphone2 = "]"
-                SerialPort1.Write(iphone2)
+                SerialPort1.Write("]")
             ElseIf IphoneCommand = "HOME" Then
-                Dim iphone As String
-                iphone = "["
-                SerialPort1.Write(iphone)
+                SerialPort1.Write("[")
             ElseIf IphoneCommand = "SIRI" Then
-                Dim iphone4 As String
-                iphone4 = "/"
-                SerialPort1.Write(iphone4)
+                SerialPort1.Write("/")
             ElseIf IphoneCommand = "SUPERSELECT" Then
-                Dim iphone2 As String
-                iphone2 = "]"
-                SerialPort1.Write(iphone2)
-                SerialPort1.Write(iphone2)
-                SerialPort1.Write(iphone2)
+                SerialPort1.Write("]")
+                SerialPort1.Write("]")
+                SerialPort1.Write("]")
 
             End If
 
@@ -284,7 +274,6 @@ Partial Public Class Form1
     Private Sub PhrasesBathroomButton_Click(sender As Object, e As EventArgs) Handles PhrasesBathroomButton.Click
         Try
             Try
-                Dim Phrases As List(Of String) = New List(Of String)
                 Dim Cnt As Integer = 0
                 ' The file is looked up in the application's own folder. The "/" separator is
                 ' accepted by Windows file APIs.
@@ -344,7 +333,6 @@ Partial Public Class Form1
     Private Sub PhrasesFoodButton_Click(sender As Object, e As EventArgs) Handles PhrasesFoodButton.Click
         Try
 
-            Dim Phrases As List(Of String) = New List(Of String)
             Dim Cnt As Integer = 0
             Dim sDir As String = My.Application.Info.DirectoryPath
             ' Same line format and rules as the Phrase1.txt loader: "label;path", first nine lines
@@ -394,7 +382,6 @@ Partial Public Class Form1
     Private Sub PhrasesBodyButton_Click(sender As Object, e As EventArgs) Handles PhrasesBodyButton.Click
         Try
 
-            Dim Phrases As List(Of String) = New List(Of String)
             Dim Cnt As Integer = 0
             Dim sDir As String = My.Application.Info.DirectoryPath
             ' Same format and failure rules as the other phrase loaders, reading Phrase3.txt.
@@ -442,7 +429,6 @@ Partial Public Class Form1
     Private Sub PhrasesGuestButton_Click(sender As Object, e As EventArgs) Handles PhrasesGuestButton.Click
         Try
 
-            Dim Phrases As List(Of String) = New List(Of String)
             Dim Cnt As Integer = 0
             Dim sDir As String = My.Application.Info.DirectoryPath
             ' Same format and failure rules as the other phrase loaders, reading Phrase4.txt.
@@ -490,7 +476,6 @@ Partial Public Class Form1
     Private Sub PhrasesFamilyButton_Click(sender As Object, e As EventArgs) Handles PhrasesFamilyButton.Click
         Try
 
-            Dim Phrases As List(Of String) = New List(Of String)
             Dim Cnt As Integer = 0
             Dim sDir As String = My.Application.Info.DirectoryPath
             ' Same format and failure rules as the other phrase loaders, reading Phrase5.txt.
@@ -538,7 +523,6 @@ Partial Public Class Form1
     Private Sub PhrasesGrandkidsButton_Click(sender As Object, e As EventArgs) Handles PhrasesGrandkidsButton.Click
         Try
 
-            Dim Phrases As List(Of String) = New List(Of String)
             Dim Cnt As Integer = 0
             Dim sDir As String = My.Application.Info.DirectoryPath
             ' Same format and failure rules as the other phrase loaders, reading Phrase6.txt.
@@ -586,7 +570,6 @@ Partial Public Class Form1
     Private Sub PhrasesOtherButton_Click(sender As Object, e As EventArgs) Handles PhrasesOtherButton.Click
         Try
 
-            Dim Phrases As List(Of String) = New List(Of String)
             Dim Cnt As Integer = 0
             Dim sDir As String = My.Application.Info.DirectoryPath
             ' Same format and failure rules as the other phrase loaders, reading Phrase7.txt.

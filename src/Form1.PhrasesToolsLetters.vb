@@ -127,7 +127,6 @@ Partial Public Class Form1
     Private Sub ControlUtilitiesButton_Click(sender As Object, e As EventArgs) Handles ControlUtilitiesButton.Click
         Try
             Try
-                Dim ControlList = New List(Of String)
                 Dim counter As Integer = 0
                 Dim line As String
                 Dim ControlFolder As String = My.Application.Info.DirectoryPath
@@ -186,7 +185,6 @@ Partial Public Class Form1
     Private Sub ControlMusicButton_Click(sender As Object, e As EventArgs) Handles ControlMusicButton.Click
         Try
             Try
-                Dim ControlList = New List(Of String)
                 Dim counter As Integer = 0
                 Dim line As String
                 Dim ControlFolder As String = My.Application.Info.DirectoryPath
@@ -237,7 +235,6 @@ Partial Public Class Form1
     Private Sub ControlFunButton_Click(sender As Object, e As EventArgs) Handles ControlFunButton.Click
         Try
             Try
-                Dim ControlList = New List(Of String)
                 Dim counter As Integer = 0
                 Dim line As String
                 Dim ControlFolder As String = My.Application.Info.DirectoryPath
@@ -292,7 +289,6 @@ Partial Public Class Form1
     Private Sub ControlNewsButton_Click(sender As Object, e As EventArgs) Handles ControlNewsButton.Click
         Try
 
-            Dim ControlList = New List(Of String)
             Dim counter As Integer = 0
             Dim line As String
             Dim ControlFolder As String = My.Application.Info.DirectoryPath
@@ -340,7 +336,6 @@ Partial Public Class Form1
     Private Sub ControlCommButton_Click(sender As Object, e As EventArgs) Handles ControlCommButton.Click
         Try
             Try
-                Dim ControlList = New List(Of String)
                 Dim counter As Integer = 0
                 Dim line As String
                 Dim ControlFolder As String = My.Application.Info.DirectoryPath
@@ -391,7 +386,6 @@ Partial Public Class Form1
     Private Sub ControlControlButton_Click(sender As Object, e As EventArgs) Handles ControlControlButton.Click
         Try
             Try
-                Dim ControlList = New List(Of String)
                 Dim counter As Integer = 0
                 Dim line As String
                 Dim ControlFolder As String = My.Application.Info.DirectoryPath
@@ -442,7 +436,6 @@ Partial Public Class Form1
     Private Sub ControlOtherButton_Click(sender As Object, e As EventArgs) Handles ControlOtherButton.Click
         Try
             Try
-                Dim ControlList = New List(Of String)
                 Dim counter As Integer = 0
                 Dim line As String
                 Dim ControlFolder As String = My.Application.Info.DirectoryPath

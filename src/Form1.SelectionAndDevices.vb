@@ -330,8 +330,7 @@ Partial Public Class Form1
                 comPORT = ""
 
                 For Each sp In My.Computer.Ports.SerialPortNames
-                    Dim itm = sp
-                    NameCombo.Items.Add(itm)
+                    NameCombo.Items.Add(sp)
                 Next
 
             Catch ex As Exception
@@ -473,8 +472,7 @@ Partial Public Class Form1
                         ' exception is swallowed, so SpeedTB shows the text while GAZESPEED keeps
                         ' its previous value.
                         If IsNumeric(theVal) Then
-                            Dim myInt As Int32 = Int32.Parse(theVal)
-                            GAZESPEED = myInt
+                            GAZESPEED = Int32.Parse(theVal)
                         End If
                     Catch ex As Exception
                     End Try
@@ -496,8 +494,7 @@ Partial Public Class Form1
                 If IsNumeric(SpeedVal) Then
                     ' Parse runs before GAZESPEED and the registry are touched, so non-integer
                     ' input changes neither and reports "4:".
-                    Dim myInt As Int32 = Int32.Parse(SpeedVal)
-                    GAZESPEED = myInt
+                    GAZESPEED = Int32.Parse(SpeedVal)
                     My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Biivo", "Speed", SpeedVal, RegistryValueKind.String)
                 Else
 
@@ -560,14 +557,10 @@ Partial Public Class Form1
                     KeyboardWord5Button.Visible = False
                     KeyboardWord6Button.Visible = False
 
-                    Dim searchText As String = ""
-
-                    searchText = KeyboardTB.Text.Trim
-                    searchText = searchText.Split(" "c).Last()
+                    Dim searchText As String = KeyboardTB.Text.Trim.Split(" "c).Last()
                     Dim totalLength As Integer = searchText.Length
 
                     If searchText <> "" Then
-                        Dim titleList As New List(Of String)
                         Dim counter As Integer = 1
 
                         Dim path As String = My.Application.Info.DirectoryPath
@@ -706,7 +699,6 @@ Partial Public Class Form1
             clientS = New TcpClient(hostname, portS)
 
             streamS = clientS.GetStream()
-            Dim dataS(128) As [Byte]
 
             ' Every command is terminated with a carriage return.
             Send_Sub(CommandString + vbCr)
@@ -725,7 +717,7 @@ Partial Public Class Form1
 
         Try
             ' The ASCII encoding turns any non-ASCII character into "?".
-            Dim dataByte As [Byte]() = System.Text.Encoding.ASCII.GetBytes(msg)
+            Dim dataByte As Byte() = System.Text.Encoding.ASCII.GetBytes(msg)
             ' Uses the clientS field, so this must run only after SendCommand has connected it.
             clientS.Client.Send(dataByte, 0, dataByte.Length, SocketFlags.None)
         Catch e As Exception

@@ -155,7 +155,6 @@ Partial Public Class Form1
 
         'Phrases
         Try
-            Dim row As New List(Of String)()
             Dim count As Integer = 0
 
             Dim CurrentPath As String = My.Application.Info.DirectoryPath
@@ -209,7 +208,6 @@ Partial Public Class Form1
 
         'BROWSER DEFUALTS
         Try
-            Dim row As New List(Of String)()
             Dim count As Integer = 0
 
             Dim CurrentPath As String = My.Application.Info.DirectoryPath
@@ -270,7 +268,6 @@ Partial Public Class Form1
 
         'CONTROL UTILITIES DEFUALTS
         Try
-            Dim row As New List(Of String)()
             Dim count As Integer = 0
 
             Dim CurrentPath As String = My.Application.Info.DirectoryPath
