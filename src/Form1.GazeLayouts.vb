@@ -12,10 +12,6 @@ Imports Tobii.EyeX.Framework
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region " Windows Form Designer generated code "
-
-#End Region
-
     ''' <summary>
     ''' Makes only the prayer screen's buttons react to gaze. Every map except BehaviorMap6 is
     ''' disposed first, so buttons on other screens stop triggering. BehaviorMap6 is then connected

@@ -7,10 +7,6 @@ Imports System.Threading
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
-#Region "Extra Code"
-
     Private Sub KeyboardtButton_Click(sender As Object, e As EventArgs) Handles KeyboardTButton.Click
         Try
             KeyboardTB.Text = KeyboardTB.Text + "t"
@@ -412,51 +408,51 @@ Partial Public Class Form1
             WebBrowser1.Focus()
 
             If BrowserCommand = "1" Then
-                WebBrowser1.Navigate(BrowserControlValue1) 'chrome numbers for browser bookmarks
+                WebBrowser1.Navigate(BrowserControlValue1)
                 BrowserCommand = ""
 
             ElseIf BrowserCommand = "2" Then
-                WebBrowser1.Navigate(BrowserControlValue2) 'chrome numbers for browser bookmarks
+                WebBrowser1.Navigate(BrowserControlValue2)
                 BrowserCommand = ""
 
             ElseIf BrowserCommand = "3" Then
-                WebBrowser1.Navigate(BrowserControlValue3) 'chrome numbers for browser bookmarks
+                WebBrowser1.Navigate(BrowserControlValue3)
                 BrowserCommand = ""
 
             ElseIf BrowserCommand = "4" Then
-                WebBrowser1.Navigate(BrowserControlValue4) 'chrome numbers for browser bookmarks
+                WebBrowser1.Navigate(BrowserControlValue4)
                 BrowserCommand = ""
 
             ElseIf BrowserCommand = "5" Then
-                WebBrowser1.Navigate(BrowserControlValue5) 'chrome numbers for browser bookmarks
+                WebBrowser1.Navigate(BrowserControlValue5)
                 BrowserCommand = ""
 
             ElseIf BrowserCommand = "6" Then
-                WebBrowser1.Navigate(BrowserControlValue6) 'chrome numbers for browser bookmarks
+                WebBrowser1.Navigate(BrowserControlValue6)
                 BrowserCommand = ""
 
             ElseIf BrowserCommand = "7" Then
-                WebBrowser1.Navigate(BrowserControlValue7) 'chrome numbers for browser bookmarks
+                WebBrowser1.Navigate(BrowserControlValue7)
                 BrowserCommand = ""
 
             ElseIf BrowserCommand = "8" Then
-                WebBrowser1.Navigate(BrowserControlValue8) 'chrome numbers for browser bookmarks
+                WebBrowser1.Navigate(BrowserControlValue8)
                 BrowserCommand = ""
 
             ElseIf BrowserCommand = "9" Then
-                WebBrowser1.Navigate(BrowserControlValue9) 'chrome numbers for browser bookmarks
+                WebBrowser1.Navigate(BrowserControlValue9)
                 BrowserCommand = ""
 
             ElseIf BrowserCommand = "10" Then
-                WebBrowser1.Navigate(BrowserControlValue10) 'chrome numbers for browser bookmarks
+                WebBrowser1.Navigate(BrowserControlValue10)
                 BrowserCommand = ""
 
             ElseIf BrowserCommand = "11" Then
-                WebBrowser1.Navigate(BrowserControlValue11) 'chrome numbers for browser bookmarks
+                WebBrowser1.Navigate(BrowserControlValue11)
                 BrowserCommand = ""
 
             ElseIf BrowserCommand = "12" Then
-                WebBrowser1.Navigate(BrowserControlValue12) 'chrome numbers for browser bookmarks
+                WebBrowser1.Navigate(BrowserControlValue12)
                 BrowserCommand = ""
 
             ElseIf BrowserCommand = "Left" Then
@@ -564,8 +560,6 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
     End Sub
-
-#End Region
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
