@@ -133,7 +133,7 @@ Public Class DeviceTests
     <Fact>
     Public Sub DeviceKeyWithTivoKeySelectedShowsTivoButton()
         Using device As New StandIn("serial-device.sh", SerialLink)
-                WaitForLink()
+            WaitForLink()
             Dim form As Form1 = OpenForm()
             Try
                 Dwell(form.TivoButton, 700)
