@@ -171,34 +171,32 @@ Partial Public Class Form1
                 Next
 
             ElseIf KeyboardCommand = "Word1" Then
-                Dim lastWord As String = KeyboardTB.Text.Trim().Split(" "c).Last
-                ' This string is trimmed the same way as the word above, so the Substring cut
-                ' lines up with the end of that word.
                 Dim typed As String = KeyboardTB.Text.Trim()
+                Dim lastWord As String = typed.Split(" "c).Last
                 KeyboardTB.Text = typed.Substring(0, typed.Length - lastWord.Length) + KeyboardWord1Button.Text + " "
 
             ElseIf KeyboardCommand = "Word2" Then
 
-                Dim lastWord As String = KeyboardTB.Text.Trim().Split(" "c).Last
                 Dim typed As String = KeyboardTB.Text.Trim()
+                Dim lastWord As String = typed.Split(" "c).Last
                 KeyboardTB.Text = typed.Substring(0, typed.Length - lastWord.Length) + KeyboardWord2Button.Text + " "
             Else
 
                 If KeyboardCommand = "Word3" Then
-                    Dim lastWord As String = KeyboardTB.Text.Trim().Split(" "c).Last
                     Dim typed As String = KeyboardTB.Text.Trim()
+                    Dim lastWord As String = typed.Split(" "c).Last
                     KeyboardTB.Text = typed.Substring(0, typed.Length - lastWord.Length) + KeyboardWord3Button.Text + " "
                 ElseIf KeyboardCommand = "Word4" Then
-                    Dim lastWord As String = KeyboardTB.Text.Trim().Split(" "c).Last
                     Dim typed As String = KeyboardTB.Text.Trim()
+                    Dim lastWord As String = typed.Split(" "c).Last
                     KeyboardTB.Text = typed.Substring(0, typed.Length - lastWord.Length) + KeyboardWord4Button.Text + " "
                 ElseIf KeyboardCommand = "Word5" Then
-                    Dim lastWord As String = KeyboardTB.Text.Trim().Split(" "c).Last
                     Dim typed As String = KeyboardTB.Text.Trim()
+                    Dim lastWord As String = typed.Split(" "c).Last
                     KeyboardTB.Text = typed.Substring(0, typed.Length - lastWord.Length) + KeyboardWord5Button.Text + " "
                 ElseIf KeyboardCommand = "Word6" Then
-                    Dim lastWord As String = KeyboardTB.Text.Trim().Split(" "c).Last
                     Dim typed As String = KeyboardTB.Text.Trim()
+                    Dim lastWord As String = typed.Split(" "c).Last
                     KeyboardTB.Text = typed.Substring(0, typed.Length - lastWord.Length) + KeyboardWord6Button.Text + " "
                 End If
             End If
